@@ -1,0 +1,4 @@
+Partial Class data
+    Inherits System.Windows.Forms.Form
+
+End Class
