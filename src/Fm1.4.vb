@@ -82,6 +82,10 @@ Partial Public Class Fm1
         Tbx_zuxian.Text = ""
         Lb_result_zix.Text = "0"
         Lb_result_zux.Text = "0"
+        ' Shown results are gone, so the "ok" of a finished calculation and the save state are
+        ' taken back: saving waits for the next 投注.
+        Lb_save_sn.Text = "" : Tool_save.Enabled = False
+        Lb_ynsg.Text = Replace(Lb_ynsg.Text, "ixlalined", "killnumed")
     End Sub
     ''' <summary>
     ''' f chooses the box state. 0 hides all 12 boxes and turns off chk_sj. 1 clears all 12, shows
