@@ -433,7 +433,7 @@ Partial Public Class Fm1
 
     Private Sub Tool_webhomepage(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tool_web.Click
         Dim hpx As String = "http://www.homepage.example"
-        Process.Start(hpx)
+        S_xdgopen(hpx)
     End Sub
     '-----显示帮助文件及关于本软件信息及软件注册信息
     Private Sub Tool_helps(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tool_help.Click

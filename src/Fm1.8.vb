@@ -14,7 +14,7 @@ Partial Public Class Fm1
     Sub S_fils_open(ByVal n As Integer)
         If OpenF1.ShowDialog() <> DialogResult.OK Then Exit Sub
         If My.Computer.FileSystem.FileExists(OpenF1.FileName) Then
-            Process.Start(OpenF1.FileName)
+            S_xdgopen(OpenF1.FileName)
         Else
             MsgBox("文件【" & OpenF1.FileName & "】不存在!" & vbCrLf & "请重新选择投注结果文件.", MsgBoxStyle.Information, "打开投注...")
         End If
@@ -22,11 +22,16 @@ Partial Public Class Fm1
 
     '-----打开随程序安装的帮助文档
     Sub s_help()
-        Dim hx As String = IO.Path.Combine(Application.StartupPath, "help.htm")
+        Dim hx As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "help.htm")
         If My.Computer.FileSystem.FileExists(hx) Then
-            Process.Start(hx)
+            S_xdgopen(hx)
         Else
             MsgBox("帮助文件不存在!" + vbCrLf + "请重新安装程序后再试！", MsgBoxStyle.Information, "抱歉...")
         End If
+    End Sub
+
+    '-----交给桌面的打开程序打开网页或文件：Mono 的 Process.Start 不会把文件与网址交给 xdg-open
+    Sub S_xdgopen(ByVal target As String)
+        Process.Start("xdg-open", """" & target & """")
     End Sub
 End Class

@@ -37,15 +37,16 @@ Partial Public Class Fm1
         S_dis_input()
     End Sub
     Private Sub Btn_data_ok_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_data_ok.Click
-        Dim tb As TextBox = F_chk_input()
-        If tb IsNot Nothing Then
+        Dim bad As TextBox = F_chk_input()
+        If bad IsNot Nothing Then
             MsgBox("每个号码框都要录入1位数字(0-9)!", MsgBoxStyle.Information, "数据确认...")
-            tb.Focus() : Exit Sub
+            bad.Focus() : Exit Sub
         End If
-        For Each t As TextBox In F_inputbox()
-            t.Enabled = False
-            With CType(Gbox1.Controls("pbx" & Mid(t.Name, IIf(t.Name.StartsWith("T"), 2, 4))), PictureBox)
-                .Image = F_dis(Val(t.Text)) : .Visible = True
+        Dim tb() As TextBox = F_inputbox()
+        For k As Integer = 0 To tb.Length - 1
+            tb(k).Enabled = False
+            With CType(Gbox1.Controls("pbx" & (k + 1)), PictureBox)
+                .Image = F_dis(Val(tb(k).Text)) : .Visible = True
             End With
         Next
         chk_sj.Enabled = False : Btn_data_ok.Enabled = False : Btn_kill.Enabled = True

@@ -1,6 +1,6 @@
 Partial Public Class data
     Inherits System.Windows.Forms.Form
-    Private Sub data_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub data_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' These three styles together make the form paint into an off-screen buffer in one pass,
         ' which avoids flicker when the large grid redraws. AllPaintingInWmPaint only has an
         ' effect alongside UserPaint.
@@ -26,6 +26,12 @@ Partial Public Class data
         Call s_DataGridView_color()
         ' Focus starts in Cbx_d_qnum so entry of a new draw can begin without a click.
         Me.Cbx_d_qnum.Select()
+    End Sub
+    '-----没有图标的格子(DBNull)显示为空白：Mono 的图片单元格不会自行把 DBNull 换成 NullValue
+    Private Sub TbDataGridView_CellFormatting(ByVal sender As Object, ByVal e As DataGridViewCellFormattingEventArgs) Handles TbDataGridView.CellFormatting
+        If IsDBNull(e.Value) AndAlso e.DesiredType Is GetType(Image) Then
+            e.Value = Nothing : e.FormattingApplied = True
+        End If
     End Sub
     Private Sub Btn_contnues(ByVal sender As Object, ByVal e As EventArgs) Handles Btn_d_changgui.Click
         ' Each view button passes its own code, 1 to 5, to s_releasbtn. A new or reordered button

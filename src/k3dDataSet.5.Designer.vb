@@ -170,6 +170,16 @@ Partial Public Class k3dDataSet
             Return CType(Me.Rows.Find(New Object() {snID}), tbRow)
         End Function
 
+        '''<summary>
+        '''The data window puts trend icons into the grid as pictures; the icon columns hold them as bytes.
+        '''</summary>
+        Protected Overrides Sub OnColumnChanging(ByVal e As Global.System.Data.DataColumnChangeEventArgs)
+            If TypeOf e.ProposedValue Is Global.System.Drawing.Image Then
+                e.ProposedValue = New Global.System.Drawing.ImageConverter().ConvertTo(e.ProposedValue, GetType(Byte()))
+            End If
+            MyBase.OnColumnChanging(e)
+        End Sub
+
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New tbRow(builder)
@@ -195,7 +205,7 @@ End Class
 Namespace k3dDataSetTableAdapters
 
     '''<summary>
-    '''表 tb 的数据适配器。Jet 在此不可用，k3d.mdb 是程序目录下的 SQLite 文件，经 Mono.Data.Sqlite 读写。
+    '''表 tb 的数据适配器。Jet 在此不可用，k3d.mdb 是程序目录(|DataDirectory|)下的 SQLite 文件，经 Mono.Data.Sqlite 读写。
     '''</summary>
     <Global.System.ComponentModel.DesignerCategoryAttribute("code"), _
      Global.System.ComponentModel.ToolboxItem(True)> _
@@ -210,7 +220,7 @@ Namespace k3dDataSetTableAdapters
             Get
                 If (Me._adapter Is Nothing) Then
                     Me._adapter = New Global.Mono.Data.Sqlite.SqliteDataAdapter("SELECT * FROM tb ORDER BY snID", _
-                        "Data Source=" & Global.System.IO.Path.Combine(Application.StartupPath, "k3d.mdb") & ";FailIfMissing=True")
+                        "Data Source=|DataDirectory|k3d.mdb;FailIfMissing=True")
                     Dim builder As New Global.Mono.Data.Sqlite.SqliteCommandBuilder(Me._adapter)
                     builder.ConflictOption = Global.System.Data.ConflictOption.OverwriteChanges
                 End If
