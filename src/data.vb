@@ -27,10 +27,11 @@ Partial Public Class data
         ' Focus starts in Cbx_d_qnum so entry of a new draw can begin without a click.
         Me.Cbx_d_qnum.Select()
     End Sub
-    '-----没有图标的格子(DBNull)显示为空白：Mono 的图片单元格不会自行把 DBNull 换成 NullValue
+    '-----没有图标的格子(DBNull)显示为空白：Mono 的图片单元格既不把 DBNull 换成 NullValue，也把空图画成叉
+    Private ReadOnly noicon As New Bitmap(1, 1)
     Private Sub TbDataGridView_CellFormatting(ByVal sender As Object, ByVal e As DataGridViewCellFormattingEventArgs) Handles TbDataGridView.CellFormatting
         If IsDBNull(e.Value) AndAlso e.DesiredType Is GetType(Image) Then
-            e.Value = Nothing : e.FormattingApplied = True
+            e.Value = noicon : e.FormattingApplied = True
         End If
     End Sub
     Private Sub Btn_contnues(ByVal sender As Object, ByVal e As EventArgs) Handles Btn_d_changgui.Click

@@ -8,9 +8,7 @@ Module Helpers
 
     '''<summary>A fresh database and a new start of the main window, as the program makes it.</summary>
     Public Function NewFm1(Optional ByVal freshDb As Boolean = True) As k3d.Fm1
-        If freshDb Then NewDb()
-        k3d.My.MyProject.Forms.data = Nothing
-        k3d.My.MyProject.Forms.Fm1 = Nothing
+        If freshDb Then NewDb() Else NewStart()
         Dim f As k3d.Fm1 = k3d.My.MyProject.Forms.Fm1
         f.Show()
         Application.DoEvents()
@@ -28,7 +26,14 @@ Module Helpers
         End Using
     End Function
 
+    '''<summary>A new start of the program: its windows are made anew when next used.</summary>
+    Public Sub NewStart()
+        k3d.My.MyProject.Forms.data = Nothing
+        k3d.My.MyProject.Forms.Fm1 = Nothing
+    End Sub
+
     Public Sub NewDb()
+        NewStart()
         If IO.File.Exists(Db) Then IO.File.Delete(Db)
         DbValue(IO.File.ReadAllText(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "k3d.sql")))
     End Sub
