@@ -7,7 +7,7 @@ Partial Public Class Fm1
 #Region "__选期号与录入开奖号码"
     ''' <summary>
     ''' Choosing a period names its three predecessors, opens the nine draw boxes and fills the
-    ''' draws already stored. The last item, "期号呢?", is no period.
+    ''' draws stored in k3d.mdb, the data window's too. The last item, "期号呢?", is no period.
     ''' </summary>
     Private Sub cbx_qnum_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbx_qnum.SelectedIndexChanged
         If cbx_qnum.SelectedIndex = cbx_qnum.Items.Count - 1 Then
@@ -19,6 +19,7 @@ Partial Public Class Fm1
         Lb_qsn1.Text = "a.第" & (Val(cbx_qnum.Text) - 3) & "期:"
         Lb_qsn2.Text = "b.第" & (Val(cbx_qnum.Text) - 2) & "期:"
         Lb_qsn3.Text = "c.第" & (Val(cbx_qnum.Text) - 1) & "期:"
+        TbTableAdapter1.Fill(K3dDataSet1.tb)
         S_get_Awardnum()
     End Sub
     '-----清除录入与结果，九个开奖号码框重新可录入
@@ -28,6 +29,7 @@ Partial Public Class Fm1
         chk_sj.Checked = False
         S_dis_Tbxinput(3)
         chk_sj.Enabled = True : Btn_data_ok.Enabled = True : Btn_data_re.Enabled = True
+        T1.Select()
     End Sub
     '-----试机号：勾选时可录入 Tbx10-Tbx12
     Private Sub chk_sj_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chk_sj.CheckedChanged

@@ -62,7 +62,7 @@ Public Class DataWindowTests
 
     <Fact>
     Public Sub ATypedDrawIsStoredRescoredAndWritten()
-        NewDb()
+        Dim f As k3d.Fm1 = NewFm1()
         DbValue("UPDATE tb SET k_1ma = '3' WHERE snID = '2009050'")
         Dim d As k3d.data = Opened()
         Assert.Contains("号码应为数字", Typed(d, "2009050", "5a2"))
@@ -82,6 +82,8 @@ Public Class DataWindowTests
 
         d.Close()
         Assert.Equal("123", Opened().TbDataGridView.Rows(13).Cells(1).Value)
+        f.cbx_qnum.SelectedItem = "2009051"
+        Assert.Equal("123", f.T7.Text & f.T8.Text & f.T9.Text)
     End Sub
 
     <Fact>
