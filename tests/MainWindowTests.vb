@@ -199,6 +199,7 @@ Public Class MainWindowTests
         Assert.Equal("", Answer(Sub() f.Tool_openfile.PerformClick()))
         f.OpenF1.FileName = IO.Path.Combine(dir, "none.txt")
         Assert.Contains("不存在", Answer(Sub() f.Tool_openfile.PerformClick()))
+        IO.Directory.Delete(dir, True)
     End Sub
 
     <Fact>

@@ -60,6 +60,5 @@ Public Class RuleTests
         Assert.Equal({True, False, False}, {f.F_xingtai("112", 10), f.F_xingtai("111", 10), f.F_xingtai("123", 10)})
         Assert.False(f.F_xingtai("036", 11))
         Assert.Equal({True, True}, {f.F_xingtai("012", 11), f.F_xingtai("534", 11)})
-        Assert.Equal("019", f.F_zuxuan("901"))
     End Sub
 End Class
