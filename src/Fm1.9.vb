@@ -159,8 +159,9 @@ Partial Public Class Fm1
         For Each r As DataGridViewRow In DataGridView1.Rows
             Dim rc As Integer = r.Cells(4).Value
             If r.Cells(5).Value <= rc And (Not rcon Or (Val(Cbx_rca.Text) <= rc And rc <= Val(Cbx_rcb.Text))) Then
+                Dim zu As String = F_zuxuan(r.Cells(6).Value)
                 zix.Add(r.Cells(6).Value)
-                If Not zux.Contains(F_zuxuan(r.Cells(6).Value)) Then zux.Add(F_zuxuan(r.Cells(6).Value))
+                If Not zux.Contains(zu) Then zux.Add(zu)
             End If
         Next
         zux.Sort()
