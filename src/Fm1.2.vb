@@ -35,22 +35,23 @@ Partial Public Class Fm1
         End Select
 
         ' The scan starts at row index 3, so a Qnum held in rows 0–2 never fills the boxes. A draw
-        ' whose column is DBNull leaves its three boxes unchanged.
+        ' whose period is missing from the table or whose column is DBNull leaves its three boxes
+        ' unchanged.
         For j As Integer = 3 To K3dDataSet1.tb.Rows.Count - 1
             If K3dDataSet1.tb.Rows(j).Item(0).ToString = Qnum Then
-                If Not IsDBNull(K3dDataSet1.tb.FindBysnID(nextnum3).Item(1)) Then
+                If K3dDataSet1.tb.FindBysnID(nextnum3) IsNot Nothing AndAlso Not IsDBNull(K3dDataSet1.tb.FindBysnID(nextnum3).Item(1)) Then
                     ' Mid is 1-based, so positions 1, 2 and 3 are the first, second and third
                     ' digit characters of the draw string.
                     T1.Text = Mid(CStr(K3dDataSet1.tb.FindBysnID(nextnum3).Item(1)), 1, 1)
                     T2.Text = Mid(CStr(K3dDataSet1.tb.FindBysnID(nextnum3).Item(1)), 2, 1)
                     T3.Text = Mid(CStr(K3dDataSet1.tb.FindBysnID(nextnum3).Item(1)), 3, 1)
                 End If
-                If Not IsDBNull(K3dDataSet1.tb.FindBysnID(nextnum2).Item(1)) Then
+                If K3dDataSet1.tb.FindBysnID(nextnum2) IsNot Nothing AndAlso Not IsDBNull(K3dDataSet1.tb.FindBysnID(nextnum2).Item(1)) Then
                     T4.Text = Mid(CStr(K3dDataSet1.tb.FindBysnID(nextnum2).Item(1)), 1, 1)
                     T5.Text = Mid(CStr(K3dDataSet1.tb.FindBysnID(nextnum2).Item(1)), 2, 1)
                     T6.Text = Mid(CStr(K3dDataSet1.tb.FindBysnID(nextnum2).Item(1)), 3, 1)
                 End If
-                If Not IsDBNull(K3dDataSet1.tb.FindBysnID(nextnum).Item(1)) Then
+                If K3dDataSet1.tb.FindBysnID(nextnum) IsNot Nothing AndAlso Not IsDBNull(K3dDataSet1.tb.FindBysnID(nextnum).Item(1)) Then
                     T7.Text = Mid(CStr(K3dDataSet1.tb.FindBysnID(nextnum).Item(1)), 1, 1)
                     T8.Text = Mid(CStr(K3dDataSet1.tb.FindBysnID(nextnum).Item(1)), 2, 1)
                     T9.Text = Mid(CStr(K3dDataSet1.tb.FindBysnID(nextnum).Item(1)), 3, 1)

@@ -92,7 +92,7 @@ Partial Public Class Fm1
                 ' reading "3" that is boxes 13, 23 and 33. If d is also ticked as a favourite the
                 ' user must choose. Cancel unticks Chk_rck1ma and all three position boxes.
                 If Chk_rck1ma.Checked = True And Chck(Val(lb_k1ma.Text)).Checked = True Then
-                    Dim Rst As MsgBoxResult = MsgBox("提醒:" & vbCrLf & vbCrLf & "您如果决定杀掉号码【" & Val(lb_k1ma.Text) & "】," & vbCrLf & "那么对胆码【" & Val(lb_k1ma.Text) & "】的选择将会被清除!" & vbCrLf & "您确定选择【" & Val(lb_k1ma.Text) & "】作为杀号吗?" & vbCrLf & vbCrLf & "杀掉请按‘确定’,否则请按‘取消’!", MsgBoxStyle.Question + MsgBoxStyle.OkCancel + MsgBoxStyle.Critical, "谨慎操作...")
+                    Dim Rst As MsgBoxResult = MsgBox("提醒:" & vbCrLf & vbCrLf & "您如果决定杀掉号码【" & Val(lb_k1ma.Text) & "】," & vbCrLf & "那么对胆码【" & Val(lb_k1ma.Text) & "】的选择将会被清除!" & vbCrLf & "您确定选择【" & Val(lb_k1ma.Text) & "】作为杀号吗?" & vbCrLf & vbCrLf & "杀掉请按‘确定’,否则请按‘取消’!", MsgBoxStyle.Question + MsgBoxStyle.OkCancel, "谨慎操作...")
                     If Rst = MsgBoxResult.Ok Then
                         Chk_rck1ma.Checked = True
                         Chck(Val(lb_k1ma.Text)).Checked = False
@@ -172,7 +172,7 @@ Partial Public Class Fm1
                 ' favourite; Cancel undoes this tick.
                 If Chck(10 + Val(sn.Text)).Checked = True And Chck(20 + Val(sn.Text)).Checked = True And Chck(30 + Val(sn.Text)).Checked = True Then
                     If Chck(Val(sn.Text)).Checked = True Then
-                        Dim Rst2 As MsgBoxResult = MsgBox("提醒:" & vbCrLf & vbCrLf & "您如果决定杀掉号码【" & Val(sn.Text) & "】," & vbCrLf & "那么对胆码【" & Val(sn.Text) & "】的选择将会被清除!" & vbCrLf & "您确定选择【" & Val(sn.Text) & "】作为杀号吗?" & vbCrLf & vbCrLf & "杀掉请按‘确定’,否则请按‘取消’!", MsgBoxStyle.Question + MsgBoxStyle.OkCancel + MsgBoxStyle.Critical, "谨慎操作...")
+                        Dim Rst2 As MsgBoxResult = MsgBox("提醒:" & vbCrLf & vbCrLf & "您如果决定杀掉号码【" & Val(sn.Text) & "】," & vbCrLf & "那么对胆码【" & Val(sn.Text) & "】的选择将会被清除!" & vbCrLf & "您确定选择【" & Val(sn.Text) & "】作为杀号吗?" & vbCrLf & vbCrLf & "杀掉请按‘确定’,否则请按‘取消’!", MsgBoxStyle.Question + MsgBoxStyle.OkCancel, "谨慎操作...")
                         If Rst2 = MsgBoxResult.Ok Then
                             Chck(Val(sn.Text)).Checked = False
                         Else
@@ -406,7 +406,7 @@ Partial Public Class Fm1
                 ' CDbl throws on text that is not a number, where Val would give 0, so the
                 ' favoured boxes' text must be numeric.
                 If Chck(Val(sn.Text)).Checked = True And Chck(10 + CDbl(sn.Text)).Checked = True And Chck(20 + CDbl(sn.Text)).Checked = True And Chck(30 + CDbl(sn.Text)).Checked = True Then
-                    Dim Rst3 As MsgBoxResult = MsgBox("提醒:" & vbCrLf & vbCrLf & "[百十个]位已全杀【" & Val(sn.Text) & "】,您如果又想选择该号为胆," & vbCrLf & "则[百十个]杀号位上对【" & Val(sn.Text) & "】!" & vbCrLf & "您确定选择【" & Val(sn.Text) & "】为胆号吗?" & vbCrLf & vbCrLf & "选择该号为胆请按‘确定’,否则请按‘取消’!", MsgBoxStyle.Question + MsgBoxStyle.OkCancel + MsgBoxStyle.Critical, "谨慎操作...")
+                    Dim Rst3 As MsgBoxResult = MsgBox("提醒:" & vbCrLf & vbCrLf & "[百十个]位已全杀【" & Val(sn.Text) & "】,您如果又想选择该号为胆," & vbCrLf & "则[百十个]杀号位上对【" & Val(sn.Text) & "】!" & vbCrLf & "您确定选择【" & Val(sn.Text) & "】为胆号吗?" & vbCrLf & vbCrLf & "选择该号为胆请按‘确定’,否则请按‘取消’!", MsgBoxStyle.Question + MsgBoxStyle.OkCancel, "谨慎操作...")
                     If Rst3 = MsgBoxResult.Ok Then
                         sn.Checked = True
                         Chck(10 + Val(sn.Text)).Checked = False

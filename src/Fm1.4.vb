@@ -294,7 +294,7 @@ Partial Public Class Fm1
                   vbCrLf + "2.录入的近期开奖结果会写入数据库!" + vbCrLf + vbCrLf + _
                   "请慎重确认:" + vbCrLf + "期号与录入的开奖数据是否一致而且正确?" + vbCrLf + vbCrLf + _
                   "如果正确,请按‘确定’保存数据," + vbCrLf + "否则,请按‘取消’,然后重新录入!", _
-                  MsgBoxStyle.ApplicationModal + MsgBoxStyle.OkCancel + MsgBoxStyle.Question + MsgBoxStyle.Critical, _
+                  MsgBoxStyle.ApplicationModal + MsgBoxStyle.OkCancel + MsgBoxStyle.Question, _
                   "谨慎操作...")
             If bx = MsgBoxResult.Ok Then
                 ' Tool_save is turned off before the write, so the same record cannot be saved
@@ -306,7 +306,7 @@ Partial Public Class Fm1
             by = MsgBox("提醒:" + vbCrLf + vbCrLf + "此操作会保存录入的数据与算号结果!" + vbCrLf + vbCrLf + _
                   "请慎重确认:" + vbCrLf + "期号与录入的开奖数据是否一致而且正确?" + vbCrLf + vbCrLf + _
                   "如果正确,请按‘确定’保存数据," + vbCrLf + "否则,请按‘取消’,然后重新录入!", _
-                  MsgBoxStyle.ApplicationModal + MsgBoxStyle.OkCancel + MsgBoxStyle.Question + MsgBoxStyle.Critical, _
+                  MsgBoxStyle.ApplicationModal + MsgBoxStyle.OkCancel + MsgBoxStyle.Question, _
                   "谨慎操作...")
             If by = MsgBoxResult.Ok Then
                 Tool_save.Enabled = False : S_data_save(1) : Tool_save.Enabled = False : Exit Sub
@@ -343,11 +343,11 @@ Partial Public Class Fm1
             If K3dDataSet1.tb.Rows(i).Item(0).ToString = qha Then
                 ' The nine digit boxes hold three draws, oldest first. T1 to T3 go to the third
                 ' period back, T4 to T6 to the second and T7 to T9 to the one just before qha.
-                ' FindBysnID gives no row when a period is missing from the table, so all three
-                ' earlier periods must already be stored.
-                K3dDataSet1.tb.FindBysnID(qhd)(1) = T1.Text + T2.Text + T3.Text
-                K3dDataSet1.tb.FindBysnID(qhc)(1) = T4.Text + T5.Text + T6.Text
-                K3dDataSet1.tb.FindBysnID(qhb)(1) = T7.Text + T8.Text + T9.Text
+                ' FindBysnID gives no row when a period is missing from the table, and that draw
+                ' is not stored.
+                If K3dDataSet1.tb.FindBysnID(qhd) IsNot Nothing Then K3dDataSet1.tb.FindBysnID(qhd)(1) = T1.Text + T2.Text + T3.Text
+                If K3dDataSet1.tb.FindBysnID(qhc) IsNot Nothing Then K3dDataSet1.tb.FindBysnID(qhc)(1) = T4.Text + T5.Text + T6.Text
+                If K3dDataSet1.tb.FindBysnID(qhb) IsNot Nothing Then K3dDataSet1.tb.FindBysnID(qhb)(1) = T7.Text + T8.Text + T9.Text
 
             End If
         Next      '勿删，确保完成循环后退出

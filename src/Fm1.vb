@@ -938,14 +938,14 @@ Partial Public Class Fm1
         Me.OpenF1.DefaultExt = "txt"
         Me.OpenF1.FileName = "福彩3D投注结果"
         Me.OpenF1.Filter = "文本文件 (*.txt)|*.txt|所有文件 (*.*)|*.*"
-        Me.OpenF1.InitialDirectory = "My.Computer.FileSystem.SpecialDirectories.MyDocuments"
+        Me.OpenF1.InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments
         Me.OpenF1.Title = "打开3D的投注结果..."
         '
         'SaveFdlg1
         '
         Me.SaveFdlg1.DefaultExt = "txt"
         Me.SaveFdlg1.Filter = "txt files (*.txt)|*.txt|All files (*.*)|*.*"
-        Me.SaveFdlg1.InitialDirectory = "My.Computer.FileSystem.SpecialDirectories.MyDocuments"
+        Me.SaveFdlg1.InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments
         '
         'Ts1
         '

@@ -270,7 +270,7 @@ Partial Public Class data
                                      "相同期号中已有开奖数据," & vbCrLf & _
                                      "如果保存,则原有结果会被覆盖!" & vbCrLf & _
                                      vbCrLf & "保存请按‘确定’,否则请按‘取消’!", _
-                                     MsgBoxStyle.OkCancel + MsgBoxStyle.Critical + MsgBoxStyle.Question, "谨慎操作...")
+                                     MsgBoxStyle.OkCancel + MsgBoxStyle.Question, "谨慎操作...")
                         ' Only Ok overwrites an existing draw. Cancel leaves the row's Item(1) as
                         ' it was.
                         If msg = MsgBoxResult.Ok Then

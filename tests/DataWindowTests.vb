@@ -35,6 +35,19 @@ Public Class DataWindowTests
     End Sub
 
     <Fact>
+    Public Sub SaveStoresTheEarlierDrawsThatHaveAPeriodInTheTable()
+        NewDb()
+        DbValue("DELETE FROM tb WHERE snID = '2009039'")
+        Dim f As k3d.Fm1 = MainWindowTests.Entered("2009041", "123456789258", False)
+        f.Btn_kill.PerformClick()
+        f.btn_getnum.PerformClick()
+        Answer(Sub() f.Tool_save.PerformClick())
+        Assert.Equal({"123", "789", "7890,8901,9012"}, {DbValue("SELECT award FROM tb WHERE snID = '2009038'"),
+                                                        DbValue("SELECT award FROM tb WHERE snID = '2009040'"),
+                                                        DbValue("SELECT k_3wei FROM tb WHERE snID = '2009041'")})
+    End Sub
+
+    <Fact>
     Public Sub TheFiveViewsShowTheirMarksAndIcons()
         NewDb()
         DbValue("UPDATE tb SET award = '582', danma = '1,5,8', k_1ma = '3', k_3wei = '0145,2468,0789', k_dingw = '5/0/0' WHERE snID = '2009041'")

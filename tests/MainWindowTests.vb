@@ -42,6 +42,9 @@ Public Class MainWindowTests
         Assert.Equal({"a.第2009038期:", "b.第2009039期:", "c.第2009040期:"}, {f.Lb_qsn1.Text, f.Lb_qsn2.Text, f.Lb_qsn3.Text})
         Assert.Equal("305" & "" & "771", f.T1.Text & f.T2.Text & f.T3.Text & f.T4.Text & f.T7.Text & f.T8.Text & f.T9.Text)
         Assert.True(f.T4.Enabled And f.chk_sj.Enabled And f.Btn_data_ok.Enabled And f.Btn_data_re.Enabled)
+        DbValue("DELETE FROM tb WHERE snID = '2009039'")
+        f.cbx_qnum.SelectedItem = "2009042"
+        Assert.Equal("" & "771" & "", f.T1.Text & f.T4.Text & f.T5.Text & f.T6.Text & f.T7.Text)
 
         Dim said As String = Answer(Sub() f.cbx_qnum.SelectedItem = "期号呢?")
         Assert.Contains("选择一个期号", said)
