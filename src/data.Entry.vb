@@ -134,7 +134,7 @@ Partial Public Class data
     ''' at least 125 columns or the indexing fails.
     ''' </summary>
     Sub s_dis_item(ByVal s As Integer) '显隐 datagridview 中项目
-        Dim Icol, i As Integer
+        Dim Icol As Integer
 
         If s = 1 Then '直选
             For Icol = 2 To 15
@@ -362,7 +362,6 @@ Partial Public Class data
 
     Sub s_yn_k1ma() '判定是否中奖 去掉1个码
         Dim irow, i, num_y As Integer
-        Dim t_kj_h() As String
         Dim t_kj_1m As String
         Dim t_sj_num() As String
 
@@ -405,7 +404,7 @@ Partial Public Class data
     End Sub
 
     Sub s_yn_khewei()  '判定是否中奖 去掉和尾码
-        Dim irow, sj_12x, sj_heu As Integer
+        Dim irow, sj_12x As Integer
 
         For irow = 0 To K3dDataSet.tb.Rows.Count - 1
 

@@ -11,8 +11,7 @@ Partial Public Class data
     ''' </summary>
     Public Sub s_yn_ksouweihe()
 
-        Dim row_i, row_max, c1, c2, c3, searchL, i, sum_hz, sum_f1, sum_f2, sum_f3 As Integer
-        Dim vert1, vert1_1, vert1_2, vert1_3, hz_new1, hz_new2, tmp1 As String
+        Dim row_i, sum_hz As Integer
 
         For row_i = 0 To K3dDataSet.tb.Rows.Count - 1
 
@@ -56,10 +55,9 @@ Partial Public Class data
     ''' </summary>
     Public Sub s_yn_kallzuxian()
 
-        Dim row_i, row_max, c1, c2, c3, searchL, i, sum_zx1, sum_f1, sum_zx2, sum_f2, sum_zx3, sum_f3, sum_f As Integer
-        Dim vert1, vert1_1, vert1_2, vert1_3, hz_new1, hz_new2, hz_new3, tmp1 As String
+        Dim row_i, c1, c2, c3, sum_zx1, sum_f1, sum_zx2, sum_f2, sum_zx3, sum_f3, sum_f As Integer
 
-        Dim j_kj1(), j_zx1(), f_zx1(), fc_zx_f1(), j_zx2(), f_zx2(), fc_zx_f2(), j_zx3(), f_zx3(), fc_zx_f3() As String
+        Dim j_kj1(), j_zx1(), j_zx2(), j_zx3() As String
 
         For row_i = 0 To K3dDataSet.tb.Rows.Count - 1
 
@@ -204,10 +202,9 @@ Partial Public Class data
     ''' </summary>
     Public Sub s_yn_kdwzuxian_bs()
 
-        Dim row_i, row_max, c1, c2, c3, searchL, i, sum_zx1, sum_f1, sum_zx2, sum_f2 As Integer
-        Dim vert1, vert1_1, vert1_2, vert1_3, hz_new1, hz_new2, tmp1 As String
+        Dim row_i As Integer
 
-        Dim j_kj1(), j_zx1(), f_zx1(), fc_zx_f1(), j_zx2(), f_zx2(), fc_zx_f2() As String
+        Dim j_kj1(), j_zx1() As String
 
         For row_i = 0 To K3dDataSet.tb.Rows.Count - 1
 
@@ -253,10 +250,9 @@ Partial Public Class data
     ''' </summary>
     Public Sub s_yn_kdwzuxian_sg()
 
-        Dim row_i, row_max, c1, c2, c3, searchL, i, sum_zx1, sum_f1, sum_zx2, sum_f2 As Integer
-        Dim vert1, vert1_1, vert1_2, vert1_3, hz_new1, hz_new2, tmp1 As String
+        Dim row_i As Integer
 
-        Dim j_kj1(), j_zx1(), f_zx1(), fc_zx_f1(), j_zx2(), f_zx2(), fc_zx_f2() As String
+        Dim j_kj1(), j_zx1() As String
 
         For row_i = 0 To K3dDataSet.tb.Rows.Count - 1
 
@@ -301,10 +297,9 @@ Partial Public Class data
     ''' </summary>
     Public Sub s_yn_kdwzuxian_bg()
 
-        Dim row_i, row_max, c1, c2, c3, searchL, i, sum_zx1, sum_f1, sum_zx2, sum_f2 As Integer
-        Dim vert1, vert1_1, vert1_2, vert1_3, hz_new1, hz_new2, tmp1 As String
+        Dim row_i As Integer
 
-        Dim j_kj1(), j_zx1(), f_zx1(), fc_zx_f1(), j_zx2(), f_zx2(), fc_zx_f2() As String
+        Dim j_kj1(), j_zx1() As String
 
         For row_i = 0 To K3dDataSet.tb.Rows.Count - 1
 
@@ -348,12 +343,10 @@ Partial Public Class data
     ''' Each group belongs to one position of the draw, and the mark goes to column 25.
     ''' </summary>
     Public Sub s_yn_k3wei()
-        Dim row_i, row_max, c1, c2, c3, searchL, i, sum_zx1, sum_f1, sum_zx2, sum_f2 As Integer
-        Dim vert1, vert1_1, vert1_2, vert1_3, hz_new1, hz_new2, tmp1, wei1, wei2 As String
+        Dim row_i, i As Integer
 
-        Dim j_kj1(), j_zx1(), f_zx1(), fc_zx_f1(), j_zx2(), f_zx2(), fc_zx_f2() As String
 
-        Dim w_kj1, wb_kj1, ws_kj1, wg_kj1 As String
+        Dim wb_kj1, ws_kj1, wg_kj1 As String
         Dim b_sb(), p_sp(), g_sg() As String
         For row_i = 0 To K3dDataSet.tb.Rows.Count - 1
 
@@ -455,7 +448,7 @@ Partial Public Class data
     ''' </summary>
     Public Sub s_yn_total()
 
-        Dim row_i, c1, c2, tsum, sum, i As Integer
+        Dim row_i, c1, c2, i As Integer
 
         Dim w_sz1 As String()
 
