@@ -79,10 +79,10 @@ Partial Public Class Fm1
         Dim c1 As Integer = Val(T7.Text), c2 As Integer = Val(T8.Text), c3 As Integer = Val(T9.Text)
         '-----基准号：有试机号用试机号，否则用上期开奖号
         Dim base() As TextBox = IIf(chk_sj.Checked, New TextBox() {Tbx10, Tbx11, Tbx12}, New TextBox() {T7, T8, T9})
-        Dim sw As Integer = (Val(base(0).Text) + Val(base(1).Text) + Val(base(2).Text)) Mod 10
+        Dim hewei As Integer = (Val(base(0).Text) + Val(base(1).Text) + Val(base(2).Text)) Mod 10
         '1.胆码：基准号和尾及其+3、+7   2.杀一码：基准号和尾+5
-        lb_dan1.Text = sw : lb_dan2.Text = (sw + 3) Mod 10 : lb_dan3.Text = (sw + 7) Mod 10
-        lb_k1ma.Text = (sw + 5) Mod 10
+        lb_dan1.Text = hewei : lb_dan2.Text = (hewei + 3) Mod 10 : lb_dan3.Text = (hewei + 7) Mod 10
+        lb_k1ma.Text = (hewei + 5) Mod 10
         '3-7.杀上期的跨度、和尾、百十合、百个合、十个差
         Lb_kuadu.Text = F_cal_kuadu(c1, c2, c3)
         Lb_hewei.Text = (c1 + c2 + c3) Mod 10
@@ -159,7 +159,7 @@ Partial Public Class Fm1
         For Each r As DataGridViewRow In DataGridView1.Rows
             Dim rc As Integer = r.Cells(4).Value
             If r.Cells(5).Value <= rc And (Not rcon Or (Val(Cbx_rca.Text) <= rc And rc <= Val(Cbx_rcb.Text))) Then
-                Dim zu As String = F_zuxuan(r.Cells(6).Value)
+                Dim zu As String = F_zuxian_num(r.Cells(6).Value)
                 zix.Add(r.Cells(6).Value)
                 If Not zux.Contains(zu) Then zux.Add(zu)
             End If
@@ -175,7 +175,7 @@ Partial Public Class Fm1
     End Sub
 
     '-----组选号码：三位数字由小到大排列
-    Public Function F_zuxuan(ByVal num As String) As String
+    Public Function F_zuxian_num(ByVal num As String) As String
         Dim d() As Char = num.ToCharArray()
         Array.Sort(d)
         Return New String(d)
@@ -200,13 +200,13 @@ Partial Public Class Fm1
     Function F_xingtai(ByVal num As String, ByVal k As Integer) As Boolean
         Dim sets() As String = {"13579", "02468", "12357", "04689", "56789", "01234", "0369", "147", "258"}
         If k < 9 Then Return num Like "[" & sets(k) & "][" & sets(k) & "][" & sets(k) & "]"
-        Dim dis As String = "", road As String = ""
+        Dim digits As String = "", road As String = ""
         For Each ch As Char In num
-            If InStr(dis, ch) = 0 Then dis = dis & ch
+            If InStr(digits, ch) = 0 Then digits = digits & ch
             If InStr(road, Val(ch) Mod 3) = 0 Then road = road & (Val(ch) Mod 3)
         Next
-        If k = 9 Then Return Len(dis) = 3
-        If k = 10 Then Return Len(dis) = 2
+        If k = 9 Then Return Len(digits) = 3
+        If k = 10 Then Return Len(digits) = 2
         Return Len(road) = 3
     End Function
 

@@ -184,7 +184,7 @@ Partial Public Class Fm1
     End Sub
 
     '-----跳光标到下一个文本框
-    Private Sub Tbx1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T1.TextChanged
+    Private Sub T1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T1.TextChanged
         ' Once a box reaches MaxLength, focus moves to the next box. If that box already has text,
         ' it is selected first so the next keystroke replaces it instead of adding to it.
         If T1.TextLength = T1.MaxLength Then
@@ -192,49 +192,49 @@ Partial Public Class Fm1
             T2.Focus()
         End If
     End Sub
-    Private Sub Tbx2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T2.TextChanged
+    Private Sub T2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T2.TextChanged
         If T2.TextLength = T2.MaxLength Then
             If T3.Text <> "" Then T3.SelectAll()
             T3.Focus()
         End If
     End Sub
-    Private Sub Tbx3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T3.TextChanged
+    Private Sub T3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T3.TextChanged
         If T3.TextLength = T3.MaxLength Then
             If T4.Text <> "" Then T4.SelectAll()
             T4.Focus()
         End If
     End Sub
-    Private Sub Tbx4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T4.TextChanged
+    Private Sub T4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T4.TextChanged
         If T4.TextLength = T4.MaxLength Then
             If T5.Text <> "" Then T5.SelectAll()
             T5.Focus()
         End If
     End Sub
-    Private Sub Tbx5_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T5.TextChanged
+    Private Sub T5_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T5.TextChanged
         If T5.TextLength = T5.MaxLength Then
             If T6.Text <> "" Then T6.SelectAll()
             T6.Focus()
         End If
     End Sub
-    Private Sub Tbx6_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T6.TextChanged
+    Private Sub T6_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T6.TextChanged
         If T6.TextLength = T6.MaxLength Then
             If T7.Text <> "" Then T7.SelectAll()
             T7.Focus()
         End If
     End Sub
-    Private Sub Tbx7_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T7.TextChanged
+    Private Sub T7_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T7.TextChanged
         If T7.TextLength = T7.MaxLength Then
             If T8.Text <> "" Then T8.SelectAll()
             T8.Focus()
         End If
     End Sub
-    Private Sub Tbx8_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T8.TextChanged
+    Private Sub T8_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T8.TextChanged
         If T8.TextLength = T8.MaxLength Then
             If T9.Text <> "" Then T9.SelectAll()
             T9.Focus()
         End If
     End Sub
-    Private Sub Tbx9_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T9.TextChanged
+    Private Sub T9_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T9.TextChanged
         ' The last box of the nine-digit group hands focus to the confirm button, not to another
         ' box.
         If T9.TextLength = T9.MaxLength Then
@@ -482,34 +482,34 @@ Partial Public Class Fm1
         Sel_check(Chk_d9)
     End Sub
 
-    Private Sub b0_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bb0.CheckedChanged
+    Private Sub bb0_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bb0.CheckedChanged
         Sel_check(bb0)
     End Sub
-    Private Sub b1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bb1.CheckedChanged
+    Private Sub bb1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bb1.CheckedChanged
         Sel_check(bb1)
     End Sub
-    Private Sub b2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bb2.CheckedChanged
+    Private Sub bb2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bb2.CheckedChanged
         Sel_check(bb2)
     End Sub
-    Private Sub b3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bb3.CheckedChanged
+    Private Sub bb3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bb3.CheckedChanged
         Sel_check(bb3)
     End Sub
-    Private Sub b4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bb4.CheckedChanged
+    Private Sub bb4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bb4.CheckedChanged
         Sel_check(bb4)
     End Sub
-    Private Sub b5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bb5.CheckedChanged
+    Private Sub bb5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bb5.CheckedChanged
         Sel_check(bb5)
     End Sub
-    Private Sub b6_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bb6.CheckedChanged
+    Private Sub bb6_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bb6.CheckedChanged
         Sel_check(bb6)
     End Sub
-    Private Sub b7_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bb7.CheckedChanged
+    Private Sub bb7_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bb7.CheckedChanged
         Sel_check(bb7)
     End Sub
-    Private Sub b8_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bb8.CheckedChanged
+    Private Sub bb8_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bb8.CheckedChanged
         Sel_check(bb8)
     End Sub
-    Private Sub b9_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bb9.CheckedChanged
+    Private Sub bb9_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bb9.CheckedChanged
         Sel_check(bb9)
     End Sub
 
@@ -637,34 +637,34 @@ Partial Public Class Fm1
         Sel_check(k9)
     End Sub
 
-    Private Sub c0_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Chk_c0.CheckedChanged
+    Private Sub Chk_c0_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Chk_c0.CheckedChanged
         Sel_check(Chk_c0)
     End Sub
-    Private Sub c1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Chk_c1.CheckedChanged
+    Private Sub Chk_c1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Chk_c1.CheckedChanged
         Sel_check(Chk_c1)
     End Sub
-    Private Sub c2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Chk_c2.CheckedChanged
+    Private Sub Chk_c2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Chk_c2.CheckedChanged
         Sel_check(Chk_c2)
     End Sub
-    Private Sub c3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Chk_c3.CheckedChanged
+    Private Sub Chk_c3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Chk_c3.CheckedChanged
         Sel_check(Chk_c3)
     End Sub
-    Private Sub c4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Chk_c4.CheckedChanged
+    Private Sub Chk_c4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Chk_c4.CheckedChanged
         Sel_check(Chk_c4)
     End Sub
-    Private Sub c5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Chk_c5.CheckedChanged
+    Private Sub Chk_c5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Chk_c5.CheckedChanged
         Sel_check(Chk_c5)
     End Sub
-    Private Sub c6_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Chk_c6.CheckedChanged
+    Private Sub Chk_c6_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Chk_c6.CheckedChanged
         Sel_check(Chk_c6)
     End Sub
-    Private Sub c7_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Chk_c7.CheckedChanged
+    Private Sub Chk_c7_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Chk_c7.CheckedChanged
         Sel_check(Chk_c7)
     End Sub
-    Private Sub c8_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Chk_c8.CheckedChanged
+    Private Sub Chk_c8_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Chk_c8.CheckedChanged
         Sel_check(Chk_c8)
     End Sub
-    Private Sub c9_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Chk_c9.CheckedChanged
+    Private Sub Chk_c9_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Chk_c9.CheckedChanged
         Sel_check(Chk_c9)
     End Sub
 

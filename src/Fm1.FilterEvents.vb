@@ -129,12 +129,7 @@ Partial Public Class Fm1
         Call sel_rclink(Chk_rchewei)
     End Sub
 
-    ''' <summary>
-    ''' The method name differs from the control name. Only the Handles clause decides which box
-    ''' raises this event, so renaming the method changes nothing, but renaming the field means
-    ''' updating this clause.
-    ''' </summary>
-    Private Sub Chk_rckuadua_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Chk_rckuadu.CheckedChanged
+    Private Sub Chk_rckuadu_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Chk_rckuadu.CheckedChanged
         Call Sel_check(Chk_rckuadu)
         Call sel_rclink(Chk_rckuadu)
     End Sub
@@ -149,11 +144,7 @@ Partial Public Class Fm1
         Call sel_rclink(chk_rchebaishi)
     End Sub
 
-    ''' <summary>
-    ''' Visual Basic names are case-insensitive, so this clause binds to chk_rchebaige even though
-    ''' the method name is cased differently.
-    ''' </summary>
-    Private Sub Chk_rchebaige_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chk_rchebaige.CheckedChanged
+    Private Sub chk_rchebaige_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chk_rchebaige.CheckedChanged
         Call Sel_check(chk_rchebaige)
         Call sel_rclink(chk_rchebaige)
     End Sub

@@ -10,28 +10,28 @@ Partial Public Class Fm1
     ''' </summary>
     Sub S_get_Awardnum()
         Dim Qnum As String = cbx_qnum.Text
-        Dim nextnum, nextnum2, nextnum3 As String
+        Dim prevnum, prevnum2, prevnum3 As String
 
         ' Issue numbers are a year followed by a three-digit serial. Only the first three issues
         ' of 2009 map back into 2008, taking 359 as its last serial. Every other issue just
         ' subtracts, so 2009010 gives 2009009, 2009008 and 2009007.
         Select Case Qnum
             Case "2009001"
-                nextnum = "2008359"
-                nextnum2 = "2008358"
-                nextnum3 = "2008357"
+                prevnum = "2008359"
+                prevnum2 = "2008358"
+                prevnum3 = "2008357"
             Case "2009002"
-                nextnum = "2009001"
-                nextnum2 = "2008359"
-                nextnum3 = "2008358"
+                prevnum = "2009001"
+                prevnum2 = "2008359"
+                prevnum3 = "2008358"
             Case "2009003"
-                nextnum = "2009002"
-                nextnum2 = "2009001"
-                nextnum3 = "2008359"
+                prevnum = "2009002"
+                prevnum2 = "2009001"
+                prevnum3 = "2008359"
             Case Else
-                nextnum = (Val(Qnum) - 1).ToString
-                nextnum2 = (Val(Qnum) - 2).ToString
-                nextnum3 = (Val(Qnum) - 3).ToString
+                prevnum = (Val(Qnum) - 1).ToString
+                prevnum2 = (Val(Qnum) - 2).ToString
+                prevnum3 = (Val(Qnum) - 3).ToString
         End Select
 
         ' The scan starts at row index 3, so a Qnum held in rows 0–2 never fills the boxes. A draw
@@ -39,22 +39,22 @@ Partial Public Class Fm1
         ' unchanged.
         For j As Integer = 3 To K3dDataSet1.tb.Rows.Count - 1
             If K3dDataSet1.tb.Rows(j).Item(0).ToString = Qnum Then
-                If K3dDataSet1.tb.FindBysnID(nextnum3) IsNot Nothing AndAlso Not IsDBNull(K3dDataSet1.tb.FindBysnID(nextnum3).Item(1)) Then
+                If K3dDataSet1.tb.FindBysnID(prevnum3) IsNot Nothing AndAlso Not IsDBNull(K3dDataSet1.tb.FindBysnID(prevnum3).Item(1)) Then
                     ' Mid is 1-based, so positions 1, 2 and 3 are the first, second and third
                     ' digit characters of the draw string.
-                    T1.Text = Mid(CStr(K3dDataSet1.tb.FindBysnID(nextnum3).Item(1)), 1, 1)
-                    T2.Text = Mid(CStr(K3dDataSet1.tb.FindBysnID(nextnum3).Item(1)), 2, 1)
-                    T3.Text = Mid(CStr(K3dDataSet1.tb.FindBysnID(nextnum3).Item(1)), 3, 1)
+                    T1.Text = Mid(CStr(K3dDataSet1.tb.FindBysnID(prevnum3).Item(1)), 1, 1)
+                    T2.Text = Mid(CStr(K3dDataSet1.tb.FindBysnID(prevnum3).Item(1)), 2, 1)
+                    T3.Text = Mid(CStr(K3dDataSet1.tb.FindBysnID(prevnum3).Item(1)), 3, 1)
                 End If
-                If K3dDataSet1.tb.FindBysnID(nextnum2) IsNot Nothing AndAlso Not IsDBNull(K3dDataSet1.tb.FindBysnID(nextnum2).Item(1)) Then
-                    T4.Text = Mid(CStr(K3dDataSet1.tb.FindBysnID(nextnum2).Item(1)), 1, 1)
-                    T5.Text = Mid(CStr(K3dDataSet1.tb.FindBysnID(nextnum2).Item(1)), 2, 1)
-                    T6.Text = Mid(CStr(K3dDataSet1.tb.FindBysnID(nextnum2).Item(1)), 3, 1)
+                If K3dDataSet1.tb.FindBysnID(prevnum2) IsNot Nothing AndAlso Not IsDBNull(K3dDataSet1.tb.FindBysnID(prevnum2).Item(1)) Then
+                    T4.Text = Mid(CStr(K3dDataSet1.tb.FindBysnID(prevnum2).Item(1)), 1, 1)
+                    T5.Text = Mid(CStr(K3dDataSet1.tb.FindBysnID(prevnum2).Item(1)), 2, 1)
+                    T6.Text = Mid(CStr(K3dDataSet1.tb.FindBysnID(prevnum2).Item(1)), 3, 1)
                 End If
-                If K3dDataSet1.tb.FindBysnID(nextnum) IsNot Nothing AndAlso Not IsDBNull(K3dDataSet1.tb.FindBysnID(nextnum).Item(1)) Then
-                    T7.Text = Mid(CStr(K3dDataSet1.tb.FindBysnID(nextnum).Item(1)), 1, 1)
-                    T8.Text = Mid(CStr(K3dDataSet1.tb.FindBysnID(nextnum).Item(1)), 2, 1)
-                    T9.Text = Mid(CStr(K3dDataSet1.tb.FindBysnID(nextnum).Item(1)), 3, 1)
+                If K3dDataSet1.tb.FindBysnID(prevnum) IsNot Nothing AndAlso Not IsDBNull(K3dDataSet1.tb.FindBysnID(prevnum).Item(1)) Then
+                    T7.Text = Mid(CStr(K3dDataSet1.tb.FindBysnID(prevnum).Item(1)), 1, 1)
+                    T8.Text = Mid(CStr(K3dDataSet1.tb.FindBysnID(prevnum).Item(1)), 2, 1)
+                    T9.Text = Mid(CStr(K3dDataSet1.tb.FindBysnID(prevnum).Item(1)), 3, 1)
                 End If
             End If
         Next
@@ -282,8 +282,8 @@ Partial Public Class Fm1
         Chk(49) = Me.sw9
 
         Dim j As Integer
-        Dim m As Integer
-        Dim z As Integer
+        Dim kdk As Integer
+        Dim cak As Integer
         If Chk_rc_hwei.Checked = True Then
             ss = 1
         End If
@@ -297,22 +297,22 @@ Partial Public Class Fm1
         Dim kuadu As Integer
         kuadu = Val(Me.Lb_kuadu.Text)
         If Chk_rc_kdu.Checked = True Then
-            m = 1
+            kdk = 1
         End If
         For i = 0 To Me.DataGridView1.RowCount - 1
             If kuadu = F_kuadu(i) Then
-                S_cal_wridata(i, m)
+                S_cal_wridata(i, kdk)
             End If
         Next
         'cal zhixuan jdthecha
         Dim hcha As Integer
         hcha = Val(Me.Lb_kcha.Text)
         If Chk_rc_ca.Checked = True Then
-            z = 1
+            cak = 1
         End If
         For i = 0 To Me.DataGridView1.RowCount - 1
             If hcha = F_hecha(i, 0) Then
-                S_cal_wridata(i, z)
+                S_cal_wridata(i, cak)
             End If
         Next
         'cal zhixuan jdthhubaishi bshe
@@ -398,17 +398,17 @@ Partial Public Class Fm1
         Dim zub2 As Integer = Val(Me.lb_zuxianb2.Text)
         Dim zuc1 As Integer = Val(Me.lb_zuxianc1.Text)
         Dim zuc2 As Integer = Val(Me.lb_zuxianc2.Text)
-        Dim zk As Integer
+        Dim ak As Integer
         If Me.Chk_rc_zxa.Checked = True Then
-            zk = 3
+            ak = 3
         ElseIf Me.Chk_rczuxiana.Checked = True And Me.Chk_rc_zxa.Checked = False Then
-            zk = 2
+            ak = 2
         End If
-        Dim hk As Integer
+        Dim bk As Integer
         If Me.Chk_rc_zxb.Checked = True Then
-            hk = 3
+            bk = 3
         ElseIf Me.Chk_rczuxianb.Checked = True And Me.Chk_rc_zxb.Checked = False Then
-            hk = 2
+            bk = 2
         End If
         Dim ck As Integer
         If Me.Chk_rc_zxc.Checked = True Then
@@ -419,10 +419,10 @@ Partial Public Class Fm1
 
         For i As Integer = 0 To Me.DataGridView1.RowCount - 1
             If F_zuxian(zua1, zua2, i) = 1 Then
-                S_cal_wridata(i, zk)
+                S_cal_wridata(i, ak)
             End If
             If F_zuxian(zub1, zub2, i) = 1 Then
-                S_cal_wridata(i, hk)
+                S_cal_wridata(i, bk)
             End If
             If F_zuxian(zuc1, zuc2, i) = 1 Then
                 S_cal_wridata(i, ck)

@@ -12,14 +12,14 @@ Partial Public Class Fm1
     ''' </summary>
     Sub Sel_check(ByVal sn As CheckBox)
 
-        Dim nor, nork, nor1, nor2, norf, norh, nork1, noras1, nmus, norx As Integer
-        Dim Mbrs, k As Integer
+        Dim nor, nork, nor1, nor2, norf, norh, nork1, noras1, norbs, norx As Integer
+        Dim norbg, k As Integer
         ' Bounds are inclusive, so this holds 115 boxes, 0 to 114. The groups of ten start at 0,
         ' 10, 20 and so on up to 80, so digit n of a group sits at base + n. Slots 90 to 101 are
         ' the twelve pattern boxes and 102 to 114 the Chk_rc and chk_rc boxes.
         Dim Chck(114) As CheckBox
         ' Filled from index 1; slot 0 stays Nothing and is never read.
-        Dim isc(4) As RadioButton
+        Dim rads(4) As RadioButton
 
 
         Chck(0) = Chk_d0 : Chck(1) = Chk_d1 : Chck(2) = Chk_d2 : Chck(3) = Chk_d3 : Chck(4) = Chk_d4 : Chck(5) = Chk_d5 : Chck(6) = Chk_d6 : Chck(7) = Chk_d7 : Chck(8) = Chk_d8 : Chck(9) = Chk_d9
@@ -36,7 +36,7 @@ Partial Public Class Fm1
         Chck(107) = chk_rchebaishi : Chck(108) = chk_rchebaige : Chck(109) = Chk_rczuxiana : Chck(110) = Chk_rczuxianb : Chck(111) = Chk_rczuxianc
         Chck(112) = Chk_rcdwzhbaishi : Chck(113) = Chk_rcdwzhshige : Chck(114) = Chk_rcdwzhbaige
 
-        isc(1) = Rad_0 : isc(2) = Rad_1 : isc(3) = Rad_2 : isc(4) = Rad_3
+        rads(1) = Rad_0 : rads(2) = Rad_1 : rads(3) = Rad_2 : rads(4) = Rad_3
 
         nork = 0
         nor1 = 0
@@ -44,9 +44,9 @@ Partial Public Class Fm1
         norf = 0
         norh = 0
         noras1 = 0
-        nmus = 0
+        norbs = 0
         nor = 0
-        Mbrs = 0
+        norbg = 0
         S_cln_result()
         ' Every call turns both save buttons off; nothing in this method turns them back on.
         btn_svzixian.Enabled = False
@@ -316,11 +316,11 @@ Partial Public Class Fm1
             For k = 70 To 79
 
                 If Chck(k).Checked = True Then
-                    nmus = nmus + 1
+                    norbs = norbs + 1
                 End If
             Next
 
-            If nmus > 9 And (sn Is Chck(70) Or sn Is Chck(71) Or sn Is Chck(72) Or sn Is Chck(73) Or sn Is Chck(74) Or sn Is Chck(75) Or sn Is Chck(76) Or sn Is Chck(77) Or sn Is Chck(78) Or sn Is Chck(79)) Then
+            If norbs > 9 And (sn Is Chck(70) Or sn Is Chck(71) Or sn Is Chck(72) Or sn Is Chck(73) Or sn Is Chck(74) Or sn Is Chck(75) Or sn Is Chck(76) Or sn Is Chck(77) Or sn Is Chck(78) Or sn Is Chck(79)) Then
                 S_msg_baoliu("百/十合")
                 sn.Checked = False
 
@@ -349,12 +349,12 @@ Partial Public Class Fm1
             For k = 80 To 89
 
                 If Chck(k).Checked = True Then
-                    Mbrs = Mbrs + 1
+                    norbg = norbg + 1
 
                 End If
             Next
 
-            If Mbrs > 9 And (sn Is Chck(80) Or sn Is Chck(81) Or sn Is Chck(82) Or sn Is Chck(83) Or sn Is Chck(84) Or sn Is Chck(85) Or sn Is Chck(86) Or sn Is Chck(87) Or sn Is Chck(88) Or sn Is Chck(89)) Then
+            If norbg > 9 And (sn Is Chck(80) Or sn Is Chck(81) Or sn Is Chck(82) Or sn Is Chck(83) Or sn Is Chck(84) Or sn Is Chck(85) Or sn Is Chck(86) Or sn Is Chck(87) Or sn Is Chck(88) Or sn Is Chck(89)) Then
                 S_msg_baoliu("百/个合")
                 sn.Checked = False
             End If
@@ -524,11 +524,11 @@ Partial Public Class Fm1
             For k = 70 To 79
 
                 If Chck(k).Checked = True Then
-                    nmus = nmus + 1
+                    norbs = norbs + 1
                 End If
             Next
 
-            If nmus > 9 And (sn Is Chck(70) Or sn Is Chck(71) Or sn Is Chck(72) Or sn Is Chck(73) Or sn Is Chck(74) Or sn Is Chck(75) Or sn Is Chck(76) Or sn Is Chck(77) Or sn Is Chck(78) Or sn Is Chck(79)) Then
+            If norbs > 9 And (sn Is Chck(70) Or sn Is Chck(71) Or sn Is Chck(72) Or sn Is Chck(73) Or sn Is Chck(74) Or sn Is Chck(75) Or sn Is Chck(76) Or sn Is Chck(77) Or sn Is Chck(78) Or sn Is Chck(79)) Then
                 S_msg_baoliu("百/十合")
                 sn.Checked = False
 
@@ -538,12 +538,12 @@ Partial Public Class Fm1
             For k = 80 To 89
 
                 If Chck(k).Checked = True Then
-                    Mbrs = Mbrs + 1
+                    norbg = norbg + 1
 
                 End If
             Next
 
-            If Mbrs > 9 And (sn Is Chck(80) Or sn Is Chck(81) Or sn Is Chck(82) Or sn Is Chck(83) Or sn Is Chck(84) Or sn Is Chck(85) Or sn Is Chck(86) Or sn Is Chck(87) Or sn Is Chck(88) Or sn Is Chck(89)) Then
+            If norbg > 9 And (sn Is Chck(80) Or sn Is Chck(81) Or sn Is Chck(82) Or sn Is Chck(83) Or sn Is Chck(84) Or sn Is Chck(85) Or sn Is Chck(86) Or sn Is Chck(87) Or sn Is Chck(88) Or sn Is Chck(89)) Then
                 S_msg_baoliu("百/个合")
                 sn.Checked = False
             End If
@@ -605,7 +605,7 @@ Partial Public Class Fm1
                 nork = nork + 1
             End If
             For nor1 = 1 To 4
-                If isc(nor1).Checked = True Then
+                If rads(nor1).Checked = True Then
                     nor2 = nor2 + 1
                 End If
             Next

@@ -404,7 +404,7 @@ Partial Public Class data
     End Sub
 
     Sub s_yn_khewei()  '判定是否中奖 去掉和尾码
-        Dim irow, sj_12x As Integer
+        Dim irow, sj_hewei As Integer
 
         For irow = 0 To K3dDataSet.tb.Rows.Count - 1
 
@@ -422,16 +422,16 @@ Partial Public Class data
 
             If (K3dDataSet.tb.Rows(irow).Item(1).ToString <> "") And (K3dDataSet.tb.Rows(irow).Item(6).ToString <> "") Then
                 ' Sum ending is the digit sum minus its tens: 7+8+9=24, 24-Int(2.4)*10=4.
-                sj_12x = Val(Mid(K3dDataSet.tb.Rows(irow).Item(1).ToString, 1, 1)) + _
+                sj_hewei = Val(Mid(K3dDataSet.tb.Rows(irow).Item(1).ToString, 1, 1)) + _
                          Val(Mid(K3dDataSet.tb.Rows(irow).Item(1).ToString, 2, 1)) + _
                          Val(Mid(K3dDataSet.tb.Rows(irow).Item(1).ToString, 3, 1)) - Int((Val(Mid(K3dDataSet.tb.Rows(irow).Item(1).ToString, 1, 1)) + _
                                                                                           Val(Mid(K3dDataSet.tb.Rows(irow).Item(1).ToString, 2, 1)) + _
                                                                                           Val(Mid(K3dDataSet.tb.Rows(irow).Item(1).ToString, 3, 1))) / 10) * 10
 
                 ' Item(6) is an excluded sum ending, so equality means a miss.
-                If sj_12x = Val(K3dDataSet.tb.Rows(irow).Item(6)) Then
+                If sj_hewei = Val(K3dDataSet.tb.Rows(irow).Item(6)) Then
                     K3dDataSet.tb.Rows(irow).Item(7) = "×"
-                ElseIf sj_12x <> Val(K3dDataSet.tb.Rows(irow).Item(6)) Then
+                ElseIf sj_hewei <> Val(K3dDataSet.tb.Rows(irow).Item(6)) Then
                     K3dDataSet.tb.Rows(irow).Item(7) = "√"
                 End If
             End If

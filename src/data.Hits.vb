@@ -347,7 +347,7 @@ Partial Public Class data
 
 
         Dim wb_kj1, ws_kj1, wg_kj1 As String
-        Dim b_sb(), p_sp(), g_sg() As String
+        Dim b_sb(), s_ss(), g_sg() As String
         For row_i = 0 To K3dDataSet.tb.Rows.Count - 1
 
             If K3dDataSet.tb.Rows(row_i)(1).ToString() = "" And K3dDataSet.tb.Rows(row_i)(24).ToString() = "" Then
@@ -372,11 +372,11 @@ Partial Public Class data
                 b_sb(2) = Mid(K3dDataSet.tb.Rows(row_i)(24).ToString(), 3, 1)
                 b_sb(3) = Mid(K3dDataSet.tb.Rows(row_i)(24).ToString(), 4, 1)
 
-                ReDim p_sp(3)
-                p_sp(0) = Mid(K3dDataSet.tb.Rows(row_i)(24).ToString(), 6, 1)
-                p_sp(1) = Mid(K3dDataSet.tb.Rows(row_i)(24).ToString(), 7, 1)
-                p_sp(2) = Mid(K3dDataSet.tb.Rows(row_i)(24).ToString(), 8, 1)
-                p_sp(3) = Mid(K3dDataSet.tb.Rows(row_i)(24).ToString(), 9, 1)
+                ReDim s_ss(3)
+                s_ss(0) = Mid(K3dDataSet.tb.Rows(row_i)(24).ToString(), 6, 1)
+                s_ss(1) = Mid(K3dDataSet.tb.Rows(row_i)(24).ToString(), 7, 1)
+                s_ss(2) = Mid(K3dDataSet.tb.Rows(row_i)(24).ToString(), 8, 1)
+                s_ss(3) = Mid(K3dDataSet.tb.Rows(row_i)(24).ToString(), 9, 1)
 
                 ReDim g_sg(3)
                 g_sg(0) = Mid(K3dDataSet.tb.Rows(row_i)(24).ToString(), 11, 1)
@@ -384,8 +384,8 @@ Partial Public Class data
                 g_sg(2) = Mid(K3dDataSet.tb.Rows(row_i)(24).ToString(), 13, 1)
                 g_sg(3) = Mid(K3dDataSet.tb.Rows(row_i)(24).ToString(), 14, 1)
 
-                Dim b_sb_i, p_sp_i, g_sg_i, flag_b_sb, flag_p_sp, flag_g_sg, flag_all As Integer
-                b_sb_i = 0 : p_sp_i = 0 : g_sg_i = 0 : flag_b_sb = 0 : flag_p_sp = 0 : flag_g_sg = 0
+                Dim b_sb_i, s_ss_i, g_sg_i, flag_b_sb, flag_s_ss, flag_g_sg, flag_all As Integer
+                b_sb_i = 0 : s_ss_i = 0 : g_sg_i = 0 : flag_b_sb = 0 : flag_s_ss = 0 : flag_g_sg = 0
                 ' A digit repeated within a group still sets that position's flag only once.
                 For i = 0 To 3
                     If b_sb(i) = wb_kj1 Then
@@ -399,14 +399,14 @@ Partial Public Class data
                 End If
 
                 For i = 0 To 3
-                    If p_sp(i) = ws_kj1 Then
-                        p_sp_i += 1
+                    If s_ss(i) = ws_kj1 Then
+                        s_ss_i += 1
                     End If
                 Next
-                If p_sp_i > 0 Then
-                    flag_p_sp = 1
+                If s_ss_i > 0 Then
+                    flag_s_ss = 1
                 Else
-                    flag_p_sp = 0
+                    flag_s_ss = 0
                 End If
 
                 For i = 0 To 3
@@ -421,7 +421,7 @@ Partial Public Class data
                 End If
 
                 flag_all = 0
-                flag_all = flag_b_sb + flag_p_sp + flag_g_sg
+                flag_all = flag_b_sb + flag_s_ss + flag_g_sg
 
                 ' The guess fails only when every position's digit lies in its own group. For
                 ' example, draw "407" with groups "0145 2468 0789" has tens digit 0 outside

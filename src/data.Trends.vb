@@ -390,7 +390,7 @@ Partial Public Class data
     End Sub
 
     ''' <summary>
-    ''' Switches to view s, from 1 to 5, matching the buttons in s_hiddenbtn. It reruns the hit
+    ''' Switches to view s, from 1 to 5, matching the buttons in s_disablebtn. It reruns the hit
     ''' checks or trend icons that the view shows.
     ''' </summary>
     Public Sub s_releasbtn(ByVal s As Integer)
@@ -398,7 +398,7 @@ Partial Public Class data
         If s = 1 Then
             s_dis_lb(1)
             s_dis_item(1)
-            s_hiddenbtn(1)
+            s_disablebtn(1)
 
 
             s_yn_danma()
@@ -415,7 +415,7 @@ Partial Public Class data
         ElseIf s = 2 Then
             s_dis_lb(2)
             s_dis_item(2)
-            s_hiddenbtn(2)
+            s_disablebtn(2)
 
             s_yn_kallzuxian()
             s_yn_kdwzuxian_bs()
@@ -428,20 +428,20 @@ Partial Public Class data
         ElseIf s = 3 Then
             s_dis_lb(3)
             s_dis_item(3)
-            s_hiddenbtn(3)
+            s_disablebtn(3)
 
             s_zshi(1)
         ElseIf s = 4 Then
             s_dis_lb(4)
             s_dis_item(4)
-            s_hiddenbtn(4)
+            s_disablebtn(4)
 
             s_zshi(2)
 
         ElseIf s = 5 Then
             s_dis_lb(5)
             s_dis_item(5)
-            s_hiddenbtn(5)
+            s_disablebtn(5)
 
 
             s_zshi(4)
@@ -456,7 +456,7 @@ Partial Public Class data
     ''' <summary>
     ''' The disabled button marks the current view. Slot 0 is unused so that indices match s.
     ''' </summary>
-    Public Sub s_hiddenbtn(ByVal s As Integer)
+    Public Sub s_disablebtn(ByVal s As Integer)
         Dim i As Integer
         Dim da(5) As Button
         da(1) = Btn_d_changgui

@@ -34,7 +34,7 @@ Partial Public Class data
             e.Value = noicon : e.FormattingApplied = True
         End If
     End Sub
-    Private Sub Btn_contnues(ByVal sender As Object, ByVal e As EventArgs) Handles Btn_d_changgui.Click
+    Private Sub Btn_changgui(ByVal sender As Object, ByVal e As EventArgs) Handles Btn_d_changgui.Click
         ' Each view button passes its own code, 1 to 5, to s_releasbtn. A new or reordered button
         ' must keep its code matched here.
         Call s_releasbtn(1)

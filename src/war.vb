@@ -7,6 +7,6 @@ Public Class war
             Tbx_award.Focus() : Exit Sub
         End If
         Lb_zix.Text = "直选: " & IIf(Array.IndexOf(Fm1.Tbx_zixian.Text.Split(" "c), Tbx_award.Text) >= 0, "中奖!", "未中")
-        Lb_zux.Text = "组选: " & IIf(Array.IndexOf(Fm1.Tbx_zuxian.Text.Split(" "c), Fm1.F_zuxuan(Tbx_award.Text)) >= 0, "中奖!", "未中")
+        Lb_zux.Text = "组选: " & IIf(Array.IndexOf(Fm1.Tbx_zuxian.Text.Split(" "c), Fm1.F_zuxian_num(Tbx_award.Text)) >= 0, "中奖!", "未中")
     End Sub
 End Class
