@@ -1,7 +1,6 @@
 Option Strict Off
 Option Explicit On
 
-Imports VB = Microsoft.VisualBasic
 Partial Public Class Fm1
     Inherits System.Windows.Forms.Form
 #Region "__相关控件（鼠标单/双击,控件选定或控件内容,输入改变等事件触发）"
@@ -309,7 +308,7 @@ Partial Public Class Fm1
                   MsgBoxStyle.ApplicationModal + MsgBoxStyle.OkCancel + MsgBoxStyle.Question, _
                   "谨慎操作...")
             If by = MsgBoxResult.Ok Then
-                Tool_save.Enabled = False : S_data_save(1) : Tool_save.Enabled = False : Exit Sub
+                Tool_save.Enabled = False : S_data_save(1) : Exit Sub
             End If
         Else : MsgBox("程序注册信息异常！" + vbCrLf + "请重新运行或重装程序后再试！" + vbCrLf + _
                 "如自己无法解决此问题，请与作者联系！", MsgBoxStyle.Information, "注册信息异常...") : Exit Sub
@@ -404,10 +403,8 @@ Partial Public Class Fm1
         TbTableAdapter1.Update(K3dDataSet1.tb)  '将 DataSet 更改调用此方法保存到数据库
     End Sub
     Private Sub Tool_opendata(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tool_dataopen.Click
-        Dim Ct As New Control
-        Dim fx As String = Application.StartupPath & "\k3d.mdb"
         ' The data window is opened only when k3d.mdb is present in the program folder.
-        If My.Computer.FileSystem.FileExists(fx) Then
+        If My.Computer.FileSystem.FileExists(Application.StartupPath & "\k3d.mdb") Then
             ' Restoring the window state brings the data window back if it was minimized.
             data.Show() : data.Activate() : data.WindowState = FormWindowState.Normal
         Else
@@ -432,8 +429,7 @@ Partial Public Class Fm1
     End Sub
 
     Private Sub Tool_webhomepage(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tool_web.Click
-        Dim hpx As String = "http://www.homepage.example"
-        S_xdgopen(hpx)
+        S_xdgopen("http://www.homepage.example")
     End Sub
     '-----显示帮助文件及关于本软件信息及软件注册信息
     Private Sub Tool_helps(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tool_help.Click

@@ -1,4 +1,3 @@
-Imports System.Windows.Forms
 Partial Public Class Fm1
     Inherits System.Windows.Forms.Form
 

@@ -1,6 +1,4 @@
 Option Explicit On
-Imports System.Data.OleDb
-Imports System.Management
 Partial Public Class Fm1
     Inherits System.Windows.Forms.Form
 

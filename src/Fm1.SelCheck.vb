@@ -12,7 +12,7 @@ Partial Public Class Fm1
     ''' </summary>
     Sub Sel_check(ByVal sn As CheckBox)
 
-        Dim nor, nork, nor1, nor2, norf, norh, nork1, noras1, norbs, norx As Integer
+        Dim nor, nork, nor1, nor2, norf, nork1, noras1, norbs, norx As Integer
         Dim norbg, k As Integer
         ' Bounds are inclusive, so this holds 115 boxes, 0 to 114. The groups of ten start at 0,
         ' 10, 20 and so on up to 80, so digit n of a group sits at base + n. Slots 90 to 101 are
@@ -42,7 +42,6 @@ Partial Public Class Fm1
         nor1 = 0
         nor2 = 0
         norf = 0
-        norh = 0
         noras1 = 0
         norbs = 0
         nor = 0

@@ -1,7 +1,3 @@
-Imports System.IO.File
-Imports System.Security.Permissions
-Imports System.Security.Principal
-
 Partial Public Class data
     Inherits System.Windows.Forms.Form
 

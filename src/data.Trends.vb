@@ -1,6 +1,3 @@
-Imports System.Data.OleDb
-Imports Microsoft.VisualBasic
-Imports Microsoft.VisualBasic.DateInterval
 Partial Public Class data
     Inherits System.Windows.Forms.Form
 
