@@ -136,7 +136,7 @@ Partial Public Class data
     Sub s_dis_item(ByVal s As Integer) '显隐 datagridview 中项目
         Dim Icol As Integer
 
-        If s = 1 Then '直选
+        If s = 1 Then '基本算号
             For Icol = 2 To 15
                 Me.TbDataGridView.Columns(Icol).Visible = True
             Next
@@ -147,7 +147,7 @@ Partial Public Class data
             For Icol = 117 To 124
                 Me.TbDataGridView.Columns(Icol).Visible = True
             Next
-        ElseIf s = 2 Then '组三
+        ElseIf s = 2 Then '组合杀号
             For Icol = 2 To 15
                 Me.TbDataGridView.Columns(Icol).Visible = False
             Next
@@ -157,7 +157,7 @@ Partial Public Class data
             For Icol = 29 To 124
                 Me.TbDataGridView.Columns(Icol).Visible = False
             Next
-        ElseIf s = 3 Then '组六
+        ElseIf s = 3 Then '合跨走势
             For Icol = 2 To 28
                 Me.TbDataGridView.Columns(Icol).Visible = False
             Next
@@ -167,7 +167,7 @@ Partial Public Class data
             For Icol = 59 To 124
                 Me.TbDataGridView.Columns(Icol).Visible = False
             Next
-        ElseIf s = 4 Then '任选
+        ElseIf s = 4 Then '常规走势
             For Icol = 2 To 88
                 Me.TbDataGridView.Columns(Icol).Visible = False
             Next
@@ -177,7 +177,7 @@ Partial Public Class data
             For Icol = 117 To 124
                 Me.TbDataGridView.Columns(Icol).Visible = False
             Next
-        ElseIf s = 5 Then '胆拖
+        ElseIf s = 5 Then '开奖走势
             For Icol = 2 To 58
                 Me.TbDataGridView.Columns(Icol).Visible = False
             Next
@@ -192,15 +192,15 @@ Partial Public Class data
 
     Sub s_d_input_verification() '数据预验证
         If Cbx_d_qnum.Text = Nothing Then
-            MsgBox("请先选择一个期号!", 48, "数据确认...")
+            MsgBox("请先选择一个期号!", MsgBoxStyle.Exclamation, "数据确认...")
             Exit Sub
         Else
             If Tbx_d_r1.Text = "" Or Tbx_d_r2.Text = "" Or Tbx_d_r3.Text = "" Then
-                MsgBox("数据不能为空!", 48, "数据确认...")
+                MsgBox("数据不能为空!", MsgBoxStyle.Exclamation, "数据确认...")
                 Exit Sub
             Else
                 If Not IsNumeric(Tbx_d_r1.Text) Or Not IsNumeric(Tbx_d_r2.Text) Or Not IsNumeric(Tbx_d_r3.Text) Then
-                    MsgBox("号码应为数字!", 48, "数据确认...")
+                    MsgBox("号码应为数字!", MsgBoxStyle.Exclamation, "数据确认...")
                     Exit Sub
                 End If
             End If

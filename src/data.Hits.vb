@@ -1,7 +1,7 @@
 Partial Public Class data
     Inherits System.Windows.Forms.Form
 
-#Region "已开奖数据源"
+#Region "杀首尾合"
     ''' <summary>
     ''' Scores the guess in column 14 against the draw in column 1 and writes the mark to column 15.
     ''' </summary>
@@ -45,7 +45,7 @@ Partial Public Class data
     End Sub
 #End Region
 
-#Region "杀选择连续数"
+#Region "通杀组选码"
     ''' <summary>
     ''' Scores the three pair guesses in column 16 and writes the mark to column 17.
     ''' </summary>
@@ -191,7 +191,7 @@ Partial Public Class data
     End Sub
 #End Region
 
-#Region "跨度未选杀（百十）"
+#Region "杀百十组选"
     ''' <summary>
     ''' Scores column 18 against the hundreds and tens digits and writes to column 19. For example,
     ''' guess "85" hits draw "582".
@@ -239,7 +239,7 @@ Partial Public Class data
     End Sub
 #End Region
 
-#Region "跨度未选杀（十个）"
+#Region "杀十个组选"
     ''' <summary>
     ''' Works like s_yn_kdwzuxian_bs but for the tens and units digits, using columns 20 and 21. For
     ''' example, guess "28" hits draw "582".
@@ -286,7 +286,7 @@ Partial Public Class data
     End Sub
 #End Region
 
-#Region "跨度未选杀（百个）"
+#Region "杀百个组选"
     ''' <summary>
     ''' Works the same way for the hundreds and units digits, using columns 22 and 23. For example,
     ''' guess "25" hits draw "582".
@@ -333,7 +333,7 @@ Partial Public Class data
     End Sub
 #End Region
 
-#Region "杀3位数"
+#Region "三位不同出"
     ''' <summary>
     ''' Scores column 24, which holds three groups of four digits at positions 1-4, 6-9 and 11-14.
     ''' Each group belongs to one position of the draw, and the mark goes to column 25.
@@ -435,7 +435,7 @@ Partial Public Class data
     End Sub
 #End Region
 
-#Region "以往预杀数据源"
+#Region "本期错项"
 
     ''' <summary>
     ''' Writes the failure count for each draw to column 26, built from the twelve result columns 3,
